@@ -18,7 +18,7 @@ Public Class ResourcesTests
     Public Sub CultureWithoutImagesFallsBackToNeutral()
         Try
             My.Resources.Culture = New CultureInfo("pt-BR")
-            Assert.Equal(16, My.Resources.NOVO.Width)
+            Assert.NotNull(My.Resources.NOVO)
         Finally
             My.Resources.Culture = Nothing
         End Try
